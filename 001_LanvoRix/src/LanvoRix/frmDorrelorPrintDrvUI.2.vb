@@ -1,0 +1,10 @@
+Namespace LanvoRix
+Partial Public Class frmDorrelorPrintDrvUI
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class
+End Namespace

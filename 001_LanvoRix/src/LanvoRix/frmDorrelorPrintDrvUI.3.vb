@@ -1,0 +1,79 @@
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices
+Imports kuwpdglu
+Imports System.IO
+
+Namespace LanvoRix
+
+Partial Public Class frmDorrelorPrintDrvUI
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Message 1024 (WM_USER) lets the host finish the dialog; all other messages go to the base
+    ''' only while the form is not disposing. Any exception here is swallowed.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        Try
+            Select Case m.Msg
+
+                Case 1024   'WM_USER
+
+                    MyBase.WndProc(m)           'confirms cmd for TRACE
+
+                    'WM_USER is useful if UIEE code needs to force completion
+                    'of the UIEE dlg. Since OK/Cancel processing typically ends
+                    'in-process it may not be possible for UIEE to initiate
+                    'completion of OK/Cancel processing. 
+                    'UIEE form must implement WndProc and check for
+                    ' KIPUI_USERMSG. In that case:
+                    '       1) WParam will contain DORRELOR_USERMSG_OK or _CANCEL. 
+                    '           These are #define in KIPUI.H
+                    '		    2) See usage in DorrelorUISample.cpp::InstallInterfaceEx()
+                    Dim lParam As IntPtr = m.LParam
+                    Dim wParam As IntPtr = m.WParam
+                    TraceWriteLine("Received WM_USER msg=" + m.Msg.ToString + " WParam=" + m.WParam.ToString + " LParam=" + m.LParam.ToString())
+                    ' WParam 1 runs FormOK and 2 runs FormCancel. Any other value is only traced.
+                    If m.WParam = New IntPtr(1) Then
+                        FormOK()
+                    ElseIf m.WParam = New IntPtr(2) Then
+                        FormCancel()
+                    End If
+
+                Case Else
+
+                    'important to check Disposing. If DDEI calls GetDefaultDevmode repeatedly
+                    'each call continues to dispose of the form object.
+                    'Not checking disposing results in double-frees and negative file HANDLE values.
+                    If (Not Me.Disposing) Then
+                        MyBase.WndProc(m)
+                    End If
+            End Select
+
+        Catch ex As Exception
+            'introduced to avoid grief of exceptions when m.LParam not initialized by KWPDG exe
+            'in some DEVMODE build modes
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' 48-57 are the top-row digit keys (Keys.D0-D9) and 96-105 the keypad digits
+    ''' (Keys.NumPad0-NumPad9).
+    ''' </summary>
+    Private Sub txtPIN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+
+        'allow numerals only to be entered into text box
+        'Use numeral_digit if no control key sequence pressed
+        '48-57 or 96-105
+        If (((e.KeyCode >= 48) And (e.KeyCode <= 57)) Or (e.KeyCode = Keys.Back) Or ((e.KeyCode >= 96) And e.KeyCode <= 105)) Then
+            e.SuppressKeyPress = False
+        Else
+            ' Suppressing also marks the key handled, so no character reaches the box.
+            e.SuppressKeyPress = True
+        End If
+
+    End Sub
+
+End Class
+
+End Namespace
