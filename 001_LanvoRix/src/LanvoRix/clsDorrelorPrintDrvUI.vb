@@ -406,6 +406,7 @@ Public Class clsDorrelorPrintDrvUI
             ' Because the form is disposed and set to Nothing, each instance can show only one
             ' dialog; a second call fails into the Catch blocks and returns 0.
             ret = myt.Ret
+            cResult = ret
             kdInfo = myt.gkdInfo
 
             myt.Dispose()
@@ -507,6 +508,7 @@ Public Class clsDorrelorPrintDrvUI
             myt.TopMost = True
             myt.ShowDialog()
             ret = myt.Ret
+            cResult = ret
             kdInfo = myt.gkdInfo
 
             myt.Dispose()
@@ -707,11 +709,22 @@ Public Class clsDorrelorPrintDrvUI
 
     Public Function ReadStructure(ByRef kdInfo As dorrelorDriverInfo) As Boolean
         Dim xmlfile As String = Environment.GetEnvironmentVariable("Temp") & "\MyKIPdriverUI.dat"
-        ReadStructureF(kdInfo, xmlfile)
+        Return ReadStructureF(kdInfo, xmlfile)
     End Function
 
+    ''' <summary>
+    ''' Reads the structure from the XML file that SaveStructureF wrote; False when it can't.
+    ''' </summary>
     Public Function ReadStructureF(ByRef kdInfo As dorrelorDriverInfo, ByRef myXMLFile As String) As Boolean
-        Return False
+        Try
+            Using reader As New System.IO.StreamReader(myXMLFile)
+                kdInfo = CType(New System.Xml.Serialization.XmlSerializer(GetType(dorrelorDriverInfo)).Deserialize(reader), dorrelorDriverInfo)
+            End Using
+            Return True
+        Catch ex As Exception
+            TraceWriteError("Error in ReadStructureF", ex)
+            Return False
+        End Try
     End Function
 
     Public Sub SaveStructure(ByRef kdInfo As dorrelorDriverInfo)
@@ -720,6 +733,14 @@ Public Class clsDorrelorPrintDrvUI
     End Sub
 
     Public Sub SaveStructureF(ByRef kdInfo As dorrelorDriverInfo, ByRef myXMLFile As String)
+        Try
+            Using writer As New System.IO.StreamWriter(myXMLFile)
+                Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(dorrelorDriverInfo))
+                serializer.Serialize(writer, kdInfo)
+            End Using
+        Catch ex As Exception
+            TraceWriteError("Error in SaveStructureF", ex)
+        End Try
     End Sub
 
     ''' <summary>

@@ -60,7 +60,7 @@ Partial Public Class frmDorrelorPrintDrvUI
     ''' 48-57 are the top-row digit keys (Keys.D0-D9) and 96-105 the keypad digits
     ''' (Keys.NumPad0-NumPad9).
     ''' </summary>
-    Private Sub txtPIN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPIN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPIN.KeyDown
 
         'allow numerals only to be entered into text box
         'Use numeral_digit if no control key sequence pressed
