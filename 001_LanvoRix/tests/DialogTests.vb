@@ -153,4 +153,57 @@ Public Class DialogTests
         Assert.Equal(CSByte(-12), colour.kdInfo.dm.dmDorrelor.dorrelorBrightness)
     End Sub
 
+    <Fact>
+    Public Sub EnableBoxesEnableTheirControls()
+        Dim ui As New clsDorrelorPrintDrvUI()
+        Dim before, stamp, header, folding As Boolean
+        Dim ret As Integer = Run(ui, Sample(), False,
+            Sub(f)
+                before = f.cboStamp.Enabled
+                f.chkStampEnable.Checked = True
+                f.chkHeaderEnable.Checked = True
+                f.chkFolderEnabled.Checked = True
+                stamp = f.cboStamp.Enabled
+                header = f.cboHeaderSize.Enabled And f.rbHeaderLead.Enabled And f.rbHeaderTrail.Enabled
+                folding = f.cboFolding.Enabled
+                f.cboStamp.SelectedIndex = 1
+            End Sub, Post(1))
+        Assert.False(before)
+        Assert.True(stamp And header And folding)
+        Assert.Equal("CONFIDENTIAL", ui.kdInfo.dm.dmDorrelor.dorrelorStampName)
+    End Sub
+
+    <Fact>
+    Public Sub SliderAndNumberBoxStayPaired()
+        Dim ui As New clsDorrelorPrintDrvUI()
+        Dim numberShown, sliderShown As Integer
+        Dim ret As Integer = Run(ui, ColourSample(), False,
+            Sub(f)
+                f.tbrBrightness.Value = 5
+                numberShown = f.nudBrightness.Value
+                f.nudColorAdjustmentGR.Value = -8
+                sliderShown = f.tbrColorAdjustmentGR.Value
+            End Sub, Post(1))
+        Assert.Equal(5, numberShown)
+        Assert.Equal(-8, sliderShown)
+        Assert.Equal(CSByte(5), ui.kdInfo.dm.dmDorrelor.dorrelorBrightness)
+        Assert.Equal(CSByte(-8), ui.kdInfo.dm.dmDorrelor.dorrelorColorAdjust1)
+    End Sub
+
+    <Fact>
+    Public Sub ColourModeShowsItsPanel()
+        Dim simpleFirst, advancedFirst, simpleAfter, advancedAfter As Boolean
+        Run(New clsDorrelorPrintDrvUI(), ColourSample(), False,
+            Sub(f)
+                f.tabMain.SelectedTab = f.tabColorOptions
+                simpleFirst = f.pnlSimple.Visible
+                advancedFirst = f.pnlAdvanced.Visible
+                f.rbAdvanced.Checked = True
+                simpleAfter = f.pnlSimple.Visible
+                advancedAfter = f.pnlAdvanced.Visible
+            End Sub, Post(2))
+        Assert.True(simpleFirst And Not advancedFirst)
+        Assert.True(advancedAfter And Not simpleAfter)
+    End Sub
+
 End Class

@@ -342,6 +342,8 @@ Partial Public Class frmDorrelorPrintDrvUI
             ' time.
             pnlSimple.Location = New System.Drawing.Point(5, 73)
             pnlAdvanced.Location = pnlSimple.Location
+            pnlSimple.Visible = rbSimple.Checked
+            pnlAdvanced.Visible = rbAdvanced.Checked
         Else
             grpInvert.Visible = True
             grpInvert.Text = GetString("str321")
@@ -633,6 +635,68 @@ Partial Public Class frmDorrelorPrintDrvUI
         grpLoadedConsumables.Visible = True
         grpPrinterMeters.Visible = True
         TraceWriteLine("Leave DisplayStatus")
+    End Sub
+
+    Private Sub chkStampEnable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkStampEnable.CheckedChanged
+        TraceWriteLine("Enter chkStampEnable_CheckedChanged")
+        If Not bFormLoading Then cboStamp.Enabled = chkStampEnable.Checked
+        TraceWriteLine("Leave chkStampEnable_CheckedChanged")
+    End Sub
+
+    Private Sub chkHeaderEnable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHeaderEnable.CheckedChanged
+        TraceWriteLine("Enter chkHeaderEnable_CheckedChanged")
+        If Not bFormLoading Then
+            cboHeaderSize.Enabled = chkHeaderEnable.Checked
+            rbHeaderLead.Enabled = chkHeaderEnable.Checked
+            rbHeaderTrail.Enabled = chkHeaderEnable.Checked
+        End If
+        TraceWriteLine("Leave chkHeaderEnable_CheckedChanged")
+    End Sub
+
+    Private Sub chkFolderEnabled_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFolderEnabled.CheckedChanged
+        TraceWriteLine("Enter chkFolderEnabled_CheckedChanged")
+        If Not bFormLoading Then cboFolding.Enabled = chkFolderEnabled.Checked
+        TraceWriteLine("Leave chkFolderEnabled_CheckedChanged")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the panel of the checked colour mode, pnlSimple or pnlAdvanced, and hides the other.
+    ''' </summary>
+    Private Sub rbColorMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbSimple.CheckedChanged, rbAdvanced.CheckedChanged
+        TraceWriteLine("Enter rbColorMode_CheckedChanged")
+        If Not bFormLoading Then
+            pnlSimple.Visible = rbSimple.Checked
+            pnlAdvanced.Visible = rbAdvanced.Checked
+        End If
+        TraceWriteLine("Leave rbColorMode_CheckedChanged")
+    End Sub
+
+    ''' <summary>
+    ''' Copies a slider's value to the number box of the same name (tbrX to nudX), clamped to the
+    ''' box's range.
+    ''' </summary>
+    Private Sub tbrColor_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbrBrightness.ValueChanged, tbrColorAdjustmentGR.ValueChanged, tbrColorAdjustmentBY.ValueChanged
+        TraceWriteLine("Enter tbrColor_ValueChanged")
+        If Not bFormLoading Then
+            Dim tbr As TrackBar = sender
+            Dim nud As NumericUpDown = pnlAdjustments.Controls("nud" & tbr.Name.Substring(3))
+            nud.Value = Math.Max(nud.Minimum, Math.Min(nud.Maximum, tbr.Value))
+        End If
+        TraceWriteLine("Leave tbrColor_ValueChanged")
+    End Sub
+
+    ''' <summary>
+    ''' Copies a number box's value to the slider of the same name (nudX to tbrX), clamped to the
+    ''' slider's range and rounded to a whole number.
+    ''' </summary>
+    Private Sub nudColor_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudBrightness.ValueChanged, nudColorAdjustmentGR.ValueChanged, nudColorAdjustmentBY.ValueChanged
+        TraceWriteLine("Enter nudColor_ValueChanged")
+        If Not bFormLoading Then
+            Dim nud As NumericUpDown = sender
+            Dim tbr As TrackBar = pnlAdjustments.Controls("tbr" & nud.Name.Substring(3))
+            tbr.Value = Math.Max(tbr.Minimum, Math.Min(tbr.Maximum, CInt(nud.Value)))
+        End If
+        TraceWriteLine("Leave nudColor_ValueChanged")
     End Sub
 
     ''' <summary>
