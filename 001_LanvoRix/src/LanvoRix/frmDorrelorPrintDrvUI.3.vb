@@ -74,6 +74,67 @@ Partial Public Class frmDorrelorPrintDrvUI
 
     End Sub
 
+    Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        TraceWriteLine("Enter btnRefresh")
+        ' Both buttons stay disabled while the status refresh runs.
+        btnRefresh.Enabled = False
+        btnInstallRequest.Enabled = False
+        goRefreshStatus()
+        btnInstallRequest.Enabled = True
+        btnRefresh.Enabled = True
+        TraceWriteLine("Leave btnRefresh")
+    End Sub
+
+    ''' <summary>
+    ''' Queries the printer and fills the status tab. The reply must hold at least 23 fields
+    ''' separated by ";"; anything shorter hides the status groups and shows INVALID.
+    ''' </summary>
+    Public Sub goRefreshStatus()
+        TraceWriteLine("Enter goRefreshStatus")
+        Dim status As New printerStatus()
+        Dim statusStr As String
+        With gkdInfo.dm.dmDorrelor
+            statusStr = IpsGlu.RefreshStatus(gkdInfo.dm.dmPublic.dmDeviceName, .dorrelorIPAddress, .dorrelorIPPort, .dorrelorUnique, .isDorrelorPortMonitor, .IPTime, .MeterA, .MeterB)
+        End With
+        Dim splits() As String = Split(statusStr, ";")
+        ' UBound 22 or more means fields 0 to 22 exist; an empty reply splits to one field.
+        If UBound(splits) >= 22 Then
+            status.Roll1Media = splits(0)
+            status.Roll2Media = splits(1)
+            status.Roll3Media = splits(2)
+            status.Roll4Media = splits(3)
+            status.Roll5Media = splits(4)
+            status.Roll1 = splits(5)
+            status.Roll2 = splits(6)
+            status.Roll3 = splits(7)
+            status.Roll4 = splits(8)
+            status.Roll5 = splits(9)
+            ' CByte throws on text that isn't a number or on values outside 0..255.
+            status.Roll1Remain = CByte(splits(10))
+            status.Roll2Remain = CByte(splits(11))
+            status.Roll3Remain = CByte(splits(12))
+            status.Roll4Remain = CByte(splits(13))
+            ' Val reads the leading number, 0 for text, and is rounded: "42.6" becomes 43.
+            status.TonerAmountRemaining = CByte(Math.Round(Val(splits(14))))
+            status.CyanTonerAmountRemaining = CByte(Math.Round(Val(splits(15))))
+            status.MagentaTonerAmountRemaining = CByte(Math.Round(Val(splits(16))))
+            status.YellowTonerAmountRemaining = CByte(Math.Round(Val(splits(17))))
+            status.PrinterMeter = splits(18)
+            status.RollInfo = splits(19)
+            status.Version = splits(20)
+            status.ErrorName = splits(21)
+            status.ErrorNumber = CInt(Math.Round(Val(splits(22))))
+            DisplayStatus(status, gkdInfo.dm.dmDorrelor.dorrelorIPAddress)
+        Else
+            tbRollInfo.Text = "INVALID"
+            grpIPAddress.Visible = False
+            grpDriverVersion.Visible = False
+            grpLoadedConsumables.Visible = False
+            grpPrinterMeters.Visible = False
+        End If
+        TraceWriteLine("Leave goRefreshStatus")
+    End Sub
+
 End Class
 
 End Namespace
