@@ -700,6 +700,36 @@ Partial Public Class frmDorrelorPrintDrvUI
     End Sub
 
     ''' <summary>
+    ''' Opens frmFind on a job owner field's entries and selects the entry it returns; when it
+    ''' returns "" the field stays as it was.
+    ''' </summary>
+    Private Sub FindEntry(ByVal cbo As ComboBox)
+        Using find As New frmFind(cbo)
+            find.ShowDialog(Me)
+            Dim index As Integer = cbo.FindStringExact(find.txtFind.Text)
+            If find.txtFind.Text <> "" And index >= 0 Then cbo.SelectedIndex = index
+        End Using
+    End Sub
+
+    Private Sub btnJobOwnerUserFind_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnJobOwnerUserFind.Click
+        TraceWriteLine("Enter btnJobOwnerUserFind_Click")
+        FindEntry(cboJobOwnerUser)
+        TraceWriteLine("Leave btnJobOwnerUserFind_Click")
+    End Sub
+
+    Private Sub btnJobOwnerDistFind_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnJobOwnerDistFind.Click
+        TraceWriteLine("Enter btnJobOwnerDistFind_Click")
+        FindEntry(cboJobOwnerDist)
+        TraceWriteLine("Leave btnJobOwnerDistFind_Click")
+    End Sub
+
+    Private Sub btnJobOwnerDescFind_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnJobOwnerDescFind.Click
+        TraceWriteLine("Enter btnJobOwnerDescFind_Click")
+        FindEntry(cboJobOwnerDesc)
+        TraceWriteLine("Leave btnJobOwnerDescFind_Click")
+    End Sub
+
+    ''' <summary>
     ''' Designer-generated disposal. Calling Dispose on the form a second time passes through here
     ''' again, and the components container is disposed each time.
     ''' </summary>
