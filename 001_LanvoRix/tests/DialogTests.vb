@@ -69,6 +69,9 @@ Public Class DialogTests
         Assert.Equal(4321, ui.kdInfo.dm.dmDorrelor.PIN)
         Assert.Equal("Bridge", ui.kdInfo.dm.dmDorrelor.dorrelorDescription)
         Assert.Equal("jsmith", ui.kdInfo.dm.dmDorrelor.dorrelorRequester)
+        Dim results As New dorrelorDriverInfo()
+        Assert.Equal(1, ui.GetResults("127.0.0.1", results))
+        Assert.Equal(CShort(3), results.dm.dmPublic.dmCopies)
     End Sub
 
     <Fact>

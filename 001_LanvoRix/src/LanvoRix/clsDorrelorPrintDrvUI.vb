@@ -70,7 +70,7 @@ Public Class clsDorrelorPrintDrvUI
     ''' <summary>
     ''' Fills the form from the kdInfo field, not from lkdInfo (only brandType is read from
     ''' lkdInfo), so the caller sets kdInfo first. The edited settings are written back to the
-    ''' kdInfo field. The return value is the form's Ret.
+    ''' kdInfo field and to the file that GetResults reads. The return value is the form's Ret.
     ''' </summary>
     Public Function ShowForm(ByRef lkdInfo As dorrelorDriverInfo, ByRef dorrelorHandle As IntPtr, dorrelorPO As IntPtr) As Integer
         TraceWriteLine("Enter ShowForm")
@@ -80,11 +80,12 @@ Public Class clsDorrelorPrintDrvUI
         gkipPO = dorrelorPO
 
         Dim ret As Integer = 0
+        Dim xmlfile As String = ""
         Try
             ' Per-printer file in %TEMP%, named from the IP address with dots turned to
             ' underscores (a.b.c.d gives gds_ip_a_b_c_d.txt). GetResults builds the same name, so
             ' the two must stay in step.
-            Dim xmlfile As String = Environment.ExpandEnvironmentVariables("%TEMP%\gds_ip_" & kdInfo.dm.dmDorrelor.dorrelorIPAddress.Replace(".", "_") & ".txt")
+            xmlfile = Environment.ExpandEnvironmentVariables("%TEMP%\gds_ip_" & kdInfo.dm.dmDorrelor.dorrelorIPAddress.Replace(".", "_") & ".txt")
             CurLang = FindLanguageID()
             ClearForm(myt)
 
@@ -408,6 +409,7 @@ Public Class clsDorrelorPrintDrvUI
             ret = myt.Ret
             cResult = ret
             kdInfo = myt.gkdInfo
+            SaveStructureF(kdInfo, xmlfile)
 
             myt.Dispose()
             myt = Nothing
