@@ -306,9 +306,8 @@ namespace DorrelorPrintDrvUI
 			else
 			{
 				// Ret = 1 marks the dialog as accepted, and FormCancel sets 2. It is assigned
-				// before the try, so an exception while saving still leaves 1, while the catch
-				// skips Hide and Close and the form stays open.
-				Ret = 1;
+				// once the settings are saved; an exception while saving is shown, and the catch
+				// skips Hide and Close so the form stays open.
 				try
 				{
 					// All settings except the job owner fields are written only when there is more
@@ -515,6 +514,7 @@ namespace DorrelorPrintDrvUI
 					{
 						Module1.gkdInfo.dm.dmDorrelor.dorrelorDescription = txtJobOwnerDesc.Text;
 					}
+					Ret = 1;
 					// The form is hidden and pending messages are processed before Close, so the
 					// window disappears at once. Cancel uses the same sequence.
 					this.Hide();
@@ -525,7 +525,8 @@ namespace DorrelorPrintDrvUI
 				{
 					ProjectData.SetProjectError(ex);
 					Exception e = ex;
-					Module1.TraceWriteError("Error in ShowForm3", e);
+					Module1.TraceWriteError("Error in FormOK", e);
+					MessageBox.Show(this, e.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 					ProjectData.ClearProjectError();
 				}
 			}

@@ -464,10 +464,9 @@ Partial Public Class frmDorrelorPrintDrvUI
             ' The accounting tab's index is 5 when the color tab exists and 4 when it doesn't.
             tabMain.SelectedIndex = 5 - IIf(bColor, 0, 1)
         Else
-            ' Ret = 1 marks the dialog as accepted, and FormCancel sets 2. It is assigned before
-            ' the Try, so an exception while saving still leaves 1, while the Catch skips Hide and
-            ' Close and the form stays open.
-            Ret = 1
+            ' Ret = 1 marks the dialog as accepted, and FormCancel sets 2. It is assigned once the
+            ' settings are saved; an exception while saving is shown, and the Catch skips Hide and
+            ' Close so the form stays open.
             Try
                 ' All settings except the job owner fields are written only when there is more
                 ' than one tab. With a single tab only the job owner fields are saved.
@@ -561,6 +560,7 @@ Partial Public Class frmDorrelorPrintDrvUI
                 gkdInfo.dm.dmDorrelor.dorrelorRequester = AccountingText(gkdInfo.ai.requester, cboJobOwnerUser, txtJobOwnerUser)
                 gkdInfo.dm.dmDorrelor.dorrelorDistribution = AccountingText(gkdInfo.ai.distribution, cboJobOwnerDist, txtJobOwnerDist)
                 gkdInfo.dm.dmDorrelor.dorrelorDescription = AccountingText(gkdInfo.ai.description, cboJobOwnerDesc, txtJobOwnerDesc)
+                Ret = 1
                 ' Hidden and pending messages processed before Close, so the window disappears
                 ' at once. Cancel uses the same sequence.
                 Me.Hide()
@@ -568,6 +568,7 @@ Partial Public Class frmDorrelorPrintDrvUI
                 Close()
             Catch ex As Exception
                 TraceWriteError("Error in FormOK", ex)
+                MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
         End If
         TraceWriteLine("Leave FormOK")
