@@ -10,7 +10,7 @@ Partial Public Class frmDorrelorPrintDrvUI
 
     ''' <summary>
     ''' Message 1024 (WM_USER) lets the host finish the dialog; all other messages go to the base
-    ''' only while the form is not disposing. Any exception here is swallowed.
+    ''' only while the form is not disposing. Any exception here is traced and swallowed.
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Try
@@ -52,20 +52,21 @@ Partial Public Class frmDorrelorPrintDrvUI
         Catch ex As Exception
             'introduced to avoid grief of exceptions when m.LParam not initialized by KWPDG exe
             'in some DEVMODE build modes
+            TraceWriteError("Error in WndProc", ex)
         End Try
 
     End Sub
 
     ''' <summary>
-    ''' 48-57 are the top-row digit keys (Keys.D0-D9) and 96-105 the keypad digits
-    ''' (Keys.NumPad0-NumPad9).
+    ''' 48-57 are the top-row digit keys (Keys.D0-D9), taken only with no modifier since Shift
+    ''' makes them type symbols, and 96-105 the keypad digits (Keys.NumPad0-NumPad9).
     ''' </summary>
     Private Sub txtPIN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPIN.KeyDown
 
         'allow numerals only to be entered into text box
         'Use numeral_digit if no control key sequence pressed
         '48-57 or 96-105
-        If (((e.KeyCode >= 48) And (e.KeyCode <= 57)) Or (e.KeyCode = Keys.Back) Or ((e.KeyCode >= 96) And e.KeyCode <= 105)) Then
+        If (((e.KeyCode >= 48) And (e.KeyCode <= 57) And (e.Modifiers = Keys.None)) Or (e.KeyCode = Keys.Back) Or ((e.KeyCode >= 96) And e.KeyCode <= 105)) Then
             e.SuppressKeyPress = False
         Else
             ' Suppressing also marks the key handled, so no character reaches the box.
