@@ -31,20 +31,19 @@ namespace WPD
                 if (file.Contains("-" + strCultureCode))
                 {
                     string sss = file.Substring(file.IndexOf("-") + 1);
-                    cultureFound = true; // Something like en-US or en-GB was found
                     // The text between the first dash and the first dot must equal the culture
                     // exactly, so "WPD.Strings-en-GB.resources" gives "en-GB". A looser match
                     // falls back to en-US.
-                    if (sss.Remove(sss.IndexOf(".")) != strCultureCode)
+                    if (sss.Remove(sss.IndexOf(".")) == strCultureCode)
                     {
-                        strCultureCode = "en-US"; // Regional variation does not match
+                        cultureFound = true; // Something like en-US or en-GB was found
                     }
                 }
             }
 
             if (!cultureFound)
             {
-                strCultureCode = "en-US"; // Language never found
+                strCultureCode = "en-US"; // Language or its regional variation never found
             }
 
             Language l = new Language();
