@@ -29,8 +29,6 @@ Partial Public Class frmDorrelorPrintDrvUI
                     '       1) WParam will contain DORRELOR_USERMSG_OK or _CANCEL. 
                     '           These are #define in KIPUI.H
                     '		    2) See usage in DorrelorUISample.cpp::InstallInterfaceEx()
-                    Dim lParam As IntPtr = m.LParam
-                    Dim wParam As IntPtr = m.WParam
                     TraceWriteLine("Received WM_USER msg=" + m.Msg.ToString + " WParam=" + m.WParam.ToString + " LParam=" + m.LParam.ToString())
                     ' WParam 1 runs FormOK and 2 runs FormCancel. Any other value is only traced.
                     If m.WParam = New IntPtr(1) Then
