@@ -56,15 +56,14 @@ Partial Public Class frmDorrelorPrintDrvUI
     End Sub
 
     ''' <summary>
-    ''' 48-57 are the top-row digit keys (Keys.D0-D9), taken only with no modifier since Shift
-    ''' makes them type symbols, and 96-105 the keypad digits (Keys.NumPad0-NumPad9).
+    ''' Takes the top-row digit keys (Keys.D0-D9) only with no modifier, since Shift makes them
+    ''' type symbols, and the keypad digits (Keys.NumPad0-NumPad9).
     ''' </summary>
     Private Sub txtPIN_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPIN.KeyDown
 
         'allow numerals only to be entered into text box
         'Use numeral_digit if no control key sequence pressed
-        '48-57 or 96-105
-        If (((e.KeyCode >= 48) And (e.KeyCode <= 57) And (e.Modifiers = Keys.None)) Or (e.KeyCode = Keys.Back) Or ((e.KeyCode >= 96) And e.KeyCode <= 105)) Then
+        If (((e.KeyCode >= Keys.D0) And (e.KeyCode <= Keys.D9) And (e.Modifiers = Keys.None)) Or (e.KeyCode = Keys.Back) Or ((e.KeyCode >= Keys.NumPad0) And e.KeyCode <= Keys.NumPad9)) Then
             e.SuppressKeyPress = False
         Else
             ' Suppressing also marks the key handled, so no character reaches the box.
