@@ -398,7 +398,7 @@ Public Class clsDorrelorPrintDrvUI
             myt.TopMost = True
             ' With no owner handle the dialog has no owner. Otherwise the raw window handle is
             ' wrapped so it can act as the modal owner.
-            If gkipPO = 0 Then
+            If gkipPO = IntPtr.Zero Then
                 myt.ShowDialog()
             Else
                 myt.ShowDialog(New NativeWindowWrapper(gkipPO))
