@@ -330,9 +330,9 @@ namespace DorrelorPrintDrvUI
 							// Copies only the last dorrelorFormsSizes entry from DorrelorFormSize.
 							// DorrelorFormSize must have at least as many entries as dorrelorFormsSizes, or
 							// indexing throws and the catch below leaves the form open.
-							int count = Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0);
-							Module1.gkdInfo.dmi.dorrelorFormsSizes[count].xval = DorrelorFormSize[Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)].xval;
-							Module1.gkdInfo.dmi.dorrelorFormsSizes[count].yval = DorrelorFormSize[Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)].yval;
+							int lastIndex = Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0);
+							Module1.gkdInfo.dmi.dorrelorFormsSizes[lastIndex].xval = DorrelorFormSize[Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)].xval;
+							Module1.gkdInfo.dmi.dorrelorFormsSizes[lastIndex].yval = DorrelorFormSize[Module1.gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)].yval;
 						}
 						Module1.gkdInfo.dm.dmDorrelor.dorrelorMediaType = cboMediaType.Text;
 						// Convert.ToInt16 and ToUInt32 round the decimal value and throw

@@ -492,9 +492,9 @@ Partial Public Class frmDorrelorPrintDrvUI
                         .dmCollate = IIf(rbCollationOff.Checked, 0, 1)
                     End With
                     ' Copies only the last dorrelorFormsSizes entry from DorrelorFormSize.
-                    Dim count As Integer = gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)
-                    gkdInfo.dmi.dorrelorFormsSizes(count).xval = DorrelorFormSize(count).xval
-                    gkdInfo.dmi.dorrelorFormsSizes(count).yval = DorrelorFormSize(count).yval
+                    Dim lastIndex As Integer = gkdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)
+                    gkdInfo.dmi.dorrelorFormsSizes(lastIndex).xval = DorrelorFormSize(lastIndex).xval
+                    gkdInfo.dmi.dorrelorFormsSizes(lastIndex).yval = DorrelorFormSize(lastIndex).yval
                     With gkdInfo.dm.dmDorrelor
                         .dorrelorMediaType = cboMediaType.Text
                         ' A negative paper scaling can't become a UInteger and throws.
