@@ -75,9 +75,9 @@ namespace DorrelorPrintDrvUI
 			// When the tray option is shown, it swaps places with the sheet feed button.
 			if (rbMediaSourceTrayFeed.Visible)
 			{
-				var d_Location = rbMediaSourceTrayFeed.Location;
+				var trayLocation = rbMediaSourceTrayFeed.Location;
 				rbMediaSourceTrayFeed.Location = rbMediaSourceSheetFeed.Location;
-				rbMediaSourceSheetFeed.Location = d_Location;
+				rbMediaSourceSheetFeed.Location = trayLocation;
 			}
 			key = "str312";
 			tabCopies.Text = modReadDll.GetString(ref key);
