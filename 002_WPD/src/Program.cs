@@ -30,11 +30,11 @@ namespace WPD
 
                 if (file.Contains("-" + strCultureCode))
                 {
-                    string sss = file.Substring(file.IndexOf("-") + 1);
+                    string cultureSuffix = file.Substring(file.IndexOf("-") + 1);
                     // The text between the first dash and the first dot must equal the culture
                     // exactly, so "WPD.Strings-en-GB.resources" gives "en-GB". A looser match
                     // falls back to en-US.
-                    if (sss.Remove(sss.IndexOf(".")) == strCultureCode)
+                    if (cultureSuffix.Remove(cultureSuffix.IndexOf(".")) == strCultureCode)
                     {
                         cultureFound = true; // Something like en-US or en-GB was found
                     }
